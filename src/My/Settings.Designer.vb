@@ -43,6 +43,14 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Https://www.editeur-compta.example/maj/Installe/")>  _
+        Public ReadOnly Property adresseTéléchargement() As String
+            Get
+                Return CType(Me("adresseTéléchargement"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -16,20 +16,21 @@ Public Class Installation
 
             Dim URL = frmTélécharge.txtFilesToDownload.Text
             frmTélécharge.txtFilesToDownload.Text &= vbCr
-            frmTélécharge.txtFilesToDownload.Text &= "Https://www.editeur-compta.example/maj/Installe/version.txt"
+            frmTélécharge.txtFilesToDownload.Text &= My.Settings.adresseTéléchargement & "version.txt"
             frmTélécharge.txtFilesToDownload.Text &= vbCr
-            frmTélécharge.txtFilesToDownload.Text &= "Https://www.editeur-compta.example/maj/Installe/Fichiers.exe"
+            frmTélécharge.txtFilesToDownload.Text &= My.Settings.adresseTéléchargement & "Fichiers.exe"
             frmTélécharge.txtFilesToDownload.Text &= vbCr
-            frmTélécharge.txtFilesToDownload.Text &= "Https://www.editeur-compta.example/maj/Installe/Aides.exe"
+            frmTélécharge.txtFilesToDownload.Text &= My.Settings.adresseTéléchargement & "Aides.exe"
             frmTélécharge.txtFilesToDownload.Text &= vbCr
-            frmTélécharge.txtFilesToDownload.Text &= "Https://www.editeur-compta.example/maj/Installe/Utilités.exe"
+            frmTélécharge.txtFilesToDownload.Text &= My.Settings.adresseTéléchargement & "Utilités.exe"
             frmTélécharge.txtFilesToDownload.Text &= vbCr
-            frmTélécharge.txtFilesToDownload.Text &= "Https://www.editeur-compta.example/maj/Installe/Logiciel.exe"
+            frmTélécharge.txtFilesToDownload.Text &= My.Settings.adresseTéléchargement & "Logiciel.exe"
             frmTélécharge.txtFilesToDownload.Text &= vbCr
-            frmTélécharge.txtFilesToDownload.Text &= "Https://www.editeur-compta.example/maj/Installe/9999.exe"
+            frmTélécharge.txtFilesToDownload.Text &= My.Settings.adresseTéléchargement & "9999.exe"
             URL = frmTélécharge.txtFilesToDownload.Text
             frmTélécharge.btnStart_Click(sender, Ae)
             frmTélécharge.Close()
+            raccourci()
         Else
             MsgBox("Installation déjà effectuée." & vbCr _
                    & "Pour installer à nouveau, vous devez supprimer le répertoire VALLELOR", MsgBoxStyle.Critical, "Attention!")
