@@ -13,7 +13,7 @@ Public Class Dialog1
             If senderVALLELOR = "Accepter" Then
 
             Else
-                frmMain.StatusStrip1.Text = "Installation suspendue."
+                frmMain.ToolStripStatusLabel1.Text = "Installation suspendue."
 
                 MsgBox("Nous vous remercions de l'intérêt porter envers nos produits et services." + Chr(13) +
                        "Pour obtenir plus d'information, contactez-nous:" + Chr(13) +
@@ -56,7 +56,7 @@ Public Class Dialog1
 
     Private Sub Refuser_Button_Click(sender As Object, e As EventArgs) Handles Refuser_Button.Click
         Try
-            frmMain.StatusStrip1.Text = "Installation suspendue."
+            frmMain.ToolStripStatusLabel1.Text = "Installation suspendue."
 
             ' After this message, End stops the process at once, so nothing after it runs.
             MsgBox("Nous vous remercions de l'intérêt porter envers nos produits et services." + Chr(13) +

@@ -22,7 +22,7 @@ Public Class CompressionDécompression
             répertoire = "U:\vallelor\Logiciel.vallelor"
             zip.AddDirectory(répertoire, System.IO.Path.GetFileName(répertoire))
             zip.Comment = "Fichiers compressés auto-extractibles."
-            zip.SaveSelfExtractor("U:\VALLELOR\Logiciels.exe", SelfExtractorFlavor.ConsoleApplication)
+            zip.SaveSelfExtractor("U:\VALLELOR\Logiciel.exe", SelfExtractorFlavor.ConsoleApplication)
         End Using
         Using zip As New ZipFile()
             répertoire = "U:\vallelor\Aides.vallelor"
