@@ -5,16 +5,15 @@ Imports System.Windows.Forms
 Namespace TAGI.Classes
 Public Class Installation
     Public Shared Sub installe()
-        Dim sender As System.Object = "modTélécharge", Ae As System.EventArgs = Nothing
+        Dim sender As System.Object = "modTélécharge", e As System.EventArgs = Nothing
         Dim répertoireInstallation As String = lecteurParDéfautVALLELOR
-        If répertoireInstallation = "" Then répertoireInstallation = My.Computer.FileSystem.GetDriveInfo(Mid(My.Computer.FileSystem.SpecialDirectories.Programs.ToString, 1, 4)).ToString
+        If répertoireInstallation = "" Then répertoireInstallation = My.Computer.FileSystem.GetDriveInfo(Mid(My.Computer.FileSystem.SpecialDirectories.Programs, 1, 4)).ToString
         répertoireInstallation = répertoireInstallation & "VALLELOR\"
 
         If My.Computer.FileSystem.DirectoryExists(répertoireInstallation) = False Then My.Computer.FileSystem.CreateDirectory(répertoireInstallation)
         If My.Computer.FileSystem.FileExists(répertoireInstallation & "agiw.exe") = False Then
             frmMain.ToolStripProgressBar1.Value = 10
 
-            Dim URL = frmTélécharge.txtFilesToDownload.Text
             frmTélécharge.txtFilesToDownload.Text &= vbCr
             frmTélécharge.txtFilesToDownload.Text &= My.Settings.adresseTéléchargement & "version.txt"
             frmTélécharge.txtFilesToDownload.Text &= vbCr
@@ -27,8 +26,7 @@ Public Class Installation
             frmTélécharge.txtFilesToDownload.Text &= My.Settings.adresseTéléchargement & "Logiciel.exe"
             frmTélécharge.txtFilesToDownload.Text &= vbCr
             frmTélécharge.txtFilesToDownload.Text &= My.Settings.adresseTéléchargement & "9999.exe"
-            URL = frmTélécharge.txtFilesToDownload.Text
-            frmTélécharge.btnStart_Click(sender, Ae)
+            frmTélécharge.btnStart_Click(sender, e)
             frmTélécharge.Close()
             raccourci()
         Else
@@ -42,8 +40,6 @@ Public Class Installation
     Public Shared Sub raccourci()
 
         Try
-
-            Dim line As String = Nothing
 
             Using sw As StreamWriter = New StreamWriter(lecteurParDéfautVALLELOR & "vallelor\maj.bat")
 
