@@ -15,9 +15,9 @@ Public Class Dialog1
             Else
                 frmMain.ToolStripStatusLabel1.Text = "Installation suspendue."
 
-                MsgBox("Nous vous remercions de l'intérêt porter envers nos produits et services." + Chr(13) +
-                       "Pour obtenir plus d'information, contactez-nous:" + Chr(13) +
-                       "par téléphone au numéro 555-555-0100" + Chr(13) +
+                MsgBox("Nous vous remercions de l'intérêt porter envers nos produits et services." + vbCr +
+                       "Pour obtenir plus d'information, contactez-nous:" + vbCr +
+                       "par téléphone au numéro 555-555-0100" + vbCr +
                        "par courriel à l'adresse info@logiciel.example", , "Aurevoir et à la prochaine!")
 
                 End
@@ -59,9 +59,9 @@ Public Class Dialog1
             frmMain.ToolStripStatusLabel1.Text = "Installation suspendue."
 
             ' After this message, End stops the process at once, so nothing after it runs.
-            MsgBox("Nous vous remercions de l'intérêt porter envers nos produits et services." + Chr(13) +
-                   "Pour obtenir plus d'information, contactez-nous:" + Chr(13) +
-                   "par téléphone au numéro 555-555-0100" + Chr(13) +
+            MsgBox("Nous vous remercions de l'intérêt porter envers nos produits et services." + vbCr +
+                   "Pour obtenir plus d'information, contactez-nous:" + vbCr +
+                   "par téléphone au numéro 555-555-0100" + vbCr +
                    "par courriel à l'adresse info@logiciel.example", , "Aurevoir et à la prochaine!")
 
             End
