@@ -36,9 +36,7 @@ Public Class Dialog1
             ' This is cleared on each load so an acceptance from an earlier showing is not carried
             ' over.
             senderVALLELOR = Nothing
-            Dim strLink2 As String = Nothing
-
-            strLink2 = "https://www.logiciel.example/fr/licensing/license.html"
+            Dim strLink2 As String = "https://www.logiciel.example/fr/licensing/license.html"
             WebBrowser1.Show()
             WebBrowser1.Navigate(New System.Uri(strLink2))
             WebBrowser1.Url = New System.Uri(strLink2)
