@@ -4,6 +4,9 @@ Imports SetUpVALLELOR.My
 
 Public Class TâchesTests
 
+    ' Les cinq archives auto-extractibles que Compression fait et qu'installe télécharge.
+    Private Shared ReadOnly nomsArchives As String() = {"9999", "Fichiers", "Aides", "Utilités", "Logiciel"}
+
     ' Les chemins Windows du programme passent par MONO_IOMAP, qui ne tient pas compte de la casse
     ' des dossiers : un lien symbolique tient lieu de ce nom sous une autre casse.
     Private Shared Sub lien(cible As String, nom As String)
@@ -32,7 +35,7 @@ Public Class TâchesTests
         Dim dossier = Directory.CreateDirectory(archives & "choix").FullName & "/"
         Dim bureau = Directory.CreateDirectory(archives & "bureau").FullName
         File.WriteAllText(archives & "version.txt", "1")
-        For Each nom In {"9999", "Fichiers", "Aides", "Utilités", "Logiciel"}
+        For Each nom In nomsArchives
             Using zip As New ZipFile()
                 zip.AddEntry(nom & ".vallelor/" & If(nom = "Logiciel", "agiw.exe", "lisezmoi.txt"), nom)
                 zip.SaveSelfExtractor(archives & nom & ".exe", SelfExtractorFlavor.ConsoleApplication)
@@ -63,7 +66,7 @@ Public Class TâchesTests
         Try
             ' Sans lecteur U:, Compression lit ses fichiers sous U:/VALLELOR et liste ses dossiers
             ' sous leurs noms littéraux (U:\VALLELOR\9999.vallelor, ...).
-            For Each nom In {"9999", "Fichiers", "Aides", "Utilités", "Logiciel"}
+            For Each nom In nomsArchives
                 Directory.CreateDirectory("U:/VALLELOR/" & nom & ".vallelor")
                 File.WriteAllText("U:/VALLELOR/" & nom & ".vallelor/lisezmoi.txt", nom)
                 lien("U:/VALLELOR/" & nom & ".vallelor", "U:\" & If(nom = "9999", "VALLELOR", "vallelor") & "\" & nom & ".vallelor")
@@ -72,7 +75,7 @@ Public Class TâchesTests
 
             TAGI.Classes.CompressionDécompression.Compression()
 
-            For Each nom In {"9999", "Fichiers", "Aides", "Utilités", "Logiciel"}
+            For Each nom In nomsArchives
                 Using zip = ZipFile.Read("U:\VALLELOR\" & nom & ".exe")
                     Using contenu As New StreamReader(zip(nom & ".vallelor/lisezmoi.txt").OpenReader())
                         Assert.Equal(nom, contenu.ReadToEnd())
